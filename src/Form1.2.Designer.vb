@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents DatenbankToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BaulisteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchiffeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoldatenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TastaturbelegungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÜberDasProgrammToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WünscheAnregungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KontaktToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyrightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DanksagungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HaftungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuellenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VersionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProduktionsketteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KleinesHandelsschiffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KleinesKriegsschiffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HandelsschiffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KriegsschiffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfanteristToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KavalleristToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MusketierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KanonierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaterialverbrauchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÖffentlicheGebäudeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WohnhausPioniereToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WohnhausSiedlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WohnhausBürgerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WohnhausKaufleuteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WohnhausAristokratenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MarktplatzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KapelleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HafenanlagenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FarmenUPlantagenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HandwerksbetriebeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerteidigungsanlagenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StrassenUBrückenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BergbauToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FeuerwehrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WirtshausToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchuleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
