@@ -1,0 +1,27 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace My
+
+    'HINWEIS: Diese Datei wird automatisch generiert. Ändern Sie sie nicht direkt. Verwenden Sie zum Ändern
+    ' den Anwendungs-Designer. (Wechseln Sie zu den Projekteigenschaften, oder doppelklicken Sie im Projektmappen-Explorer auf den Knoten "My Project".)
+    ' Nehmen Sie auf der Registerkarte "Anwendung" Änderungen vor.
+    '
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.WindowsApplication1.Form1
+        End Sub
+    End Class
+End Namespace
