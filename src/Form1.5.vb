@@ -284,7 +284,7 @@ Partial Public Class Form1
     ''' that name in the Pictures folder.
     ''' </summary>
     Private Sub HolzbrückeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HolzbrückeToolStripMenuItem.Click
-        TextBox1.Text = "Name: Holzrücke" + vbNewLine + vbNewLine + "Baukosten:" + vbNewLine + "Gold: 10" + vbNewLine + "Werkzeuge: ---" + vbNewLine + "Holz: 2" + vbNewLine + "Ziegel: ---" + vbNewLine + vbNewLine + "Verfügbar ab: Beginn" + vbNewLine + vbNewLine + "Grösse: 1x1" + vbNewLine + vbNewLine + "Beschreibung:" + vbNewLine + "Mit der Holzbrücke überwindet Ihr Flüsse."
+        TextBox1.Text = "Name: Holzbrücke" + vbNewLine + vbNewLine + "Baukosten:" + vbNewLine + "Gold: 10" + vbNewLine + "Werkzeuge: ---" + vbNewLine + "Holz: 2" + vbNewLine + "Ziegel: ---" + vbNewLine + vbNewLine + "Verfügbar ab: Beginn" + vbNewLine + vbNewLine + "Grösse: 1x1" + vbNewLine + vbNewLine + "Beschreibung:" + vbNewLine + "Mit der Holzbrücke überwindet Ihr Flüsse."
         img.Load("Pictures/Holzbrücke.jpg")
         img.Parent = Me
         img.Left = 250
