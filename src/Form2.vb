@@ -150,6 +150,77 @@ Partial Public Class Form2
         TextBox73.Text = Math.Round(Convert.ToDecimal(TextBox73.Text), 2).ToString
     End Sub
 
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' The boxes the designer fills with "0.00" are not set by Berechnen, so they keep their text.
+        TextBox1.Text = ""
+        TextBox2.Text = ""
+        TextBox3.Text = ""
+        TextBox4.Text = ""
+        TextBox5.Text = ""
+        TextBox6.Text = ""
+        TextBox14.Text = ""
+        TextBox22.Text = ""
+        TextBox30.Text = ""
+        TextBox38.Text = ""
+        TextBox46.Text = ""
+        TextBox7.Text = ""
+        TextBox15.Text = ""
+        TextBox23.Text = ""
+        TextBox31.Text = ""
+        TextBox47.Text = ""
+        TextBox8.Text = ""
+        TextBox16.Text = ""
+        TextBox24.Text = ""
+        TextBox32.Text = ""
+        TextBox40.Text = ""
+        TextBox48.Text = ""
+        TextBox17.Text = ""
+        TextBox25.Text = ""
+        TextBox33.Text = ""
+        TextBox41.Text = ""
+        TextBox49.Text = ""
+        TextBox18.Text = ""
+        TextBox26.Text = ""
+        TextBox34.Text = ""
+        TextBox42.Text = ""
+        TextBox50.Text = ""
+        TextBox27.Text = ""
+        TextBox35.Text = ""
+        TextBox43.Text = ""
+        TextBox51.Text = ""
+        TextBox36.Text = ""
+        TextBox44.Text = ""
+        TextBox52.Text = ""
+        TextBox37.Text = ""
+        TextBox45.Text = ""
+        TextBox53.Text = ""
+        TextBox54.Text = ""
+        TextBox56.Text = ""
+        TextBox55.Text = ""
+        TextBox59.Text = ""
+        TextBox58.Text = ""
+        TextBox57.Text = ""
+        TextBox60.Text = ""
+        TextBox65.Text = ""
+        TextBox62.Text = ""
+        TextBox61.Text = ""
+        TextBox64.Text = ""
+        TextBox63.Text = ""
+        TextBox67.Text = ""
+        TextBox66.Text = ""
+        TextBox68.Text = ""
+        TextBox70.Text = ""
+        TextBox69.Text = ""
+        TextBox71.Text = ""
+        TextBox72.Text = ""
+        TextBox74.Text = ""
+        TextBox73.Text = ""
+    End Sub
+
 
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
