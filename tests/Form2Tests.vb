@@ -1,0 +1,55 @@
+Public Class Form2Tests
+
+    Private Shared Function Feld(ByVal f As Form, ByVal name As String) As TextBox
+        Return DirectCast(f.Controls.Find(name, True).Single(), TextBox)
+    End Function
+
+    Private Shared Function MaterialrechnerÖffnen(ByVal hauptfenster As Form1) As Form2
+        hauptfenster.MaterialverbrauchToolStripMenuItem1.PerformClick()
+        Return Application.OpenForms.OfType(Of Form2)().Single()
+    End Function
+
+    <Fact>
+    Public Sub BerechnenFülltWarenUndGebäude()
+        Using hauptfenster As New Form1()
+            Dim rechner = MaterialrechnerÖffnen(hauptfenster)
+            Try
+                Feld(rechner, "TextBox1").Text = "1000"
+                Feld(rechner, "TextBox2").Text = "2000"
+                Feld(rechner, "TextBox4").Text = "abc"
+                rechner.Button1.PerformClick()
+                Assert.Equal("11.88", Feld(rechner, "TextBox6").Text)
+                Assert.Equal("23.75", Feld(rechner, "TextBox14").Text)
+                Assert.Equal("0", Feld(rechner, "TextBox22").Text)
+                Assert.Equal("35.63", Feld(rechner, "TextBox46").Text)
+                Assert.Equal("47.51", Feld(rechner, "TextBox54").Text)
+                ' 1000 * 0.000125 = 0.125 rounds to the even 0.12; 2000 * 0.005625 = 11.25.
+                Assert.Equal("11.37", Feld(rechner, "TextBox47").Text)
+
+                rechner.Button3.PerformClick()
+                For Each name In {"TextBox1", "TextBox2", "TextBox4", "TextBox6", "TextBox46", "TextBox54", "TextBox73"}
+                    Assert.Equal("", Feld(rechner, name).Text)
+                Next
+                Assert.Equal("0.00", Feld(rechner, "TextBox9").Text)
+                Assert.Equal("0.00", Feld(rechner, "TextBox39").Text)
+            Finally
+                rechner.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SchliessenSchliesstUndMenüÖffnetNeu()
+        Using hauptfenster As New Form1()
+            Dim rechner = MaterialrechnerÖffnen(hauptfenster)
+            Assert.True(rechner.Visible)
+            Assert.True(Feld(rechner, "TextBox1").Visible)
+            rechner.Button2.PerformClick()
+            Assert.True(rechner.IsDisposed)
+            Assert.Empty(Application.OpenForms.OfType(Of Form2)())
+            Dim neu = MaterialrechnerÖffnen(hauptfenster)
+            Assert.NotSame(rechner, neu)
+            neu.Close()
+        End Using
+    End Sub
+End Class
