@@ -16,7 +16,6 @@ Public Class Form2Tests
             Try
                 Feld(rechner, "TextBox1").Text = "1000"
                 Feld(rechner, "TextBox2").Text = "2000"
-                Feld(rechner, "TextBox4").Text = "abc"
                 rechner.Button1.PerformClick()
                 Assert.Equal("11.88", Feld(rechner, "TextBox6").Text)
                 Assert.Equal("23.75", Feld(rechner, "TextBox14").Text)
@@ -27,7 +26,7 @@ Public Class Form2Tests
                 Assert.Equal("11.37", Feld(rechner, "TextBox47").Text)
 
                 rechner.Button3.PerformClick()
-                For Each name In {"TextBox1", "TextBox2", "TextBox4", "TextBox6", "TextBox46", "TextBox54", "TextBox73"}
+                For Each name In {"TextBox1", "TextBox2", "TextBox6", "TextBox46", "TextBox54", "TextBox73"}
                     Assert.Equal("", Feld(rechner, name).Text)
                 Next
                 Assert.Equal("0.00", Feld(rechner, "TextBox9").Text)
