@@ -3,7 +3,7 @@
 Public Class Form1Tests
 
     ' img (100 x 100) and img2 (568 x 410) are private to Form1; they are told apart by their size.
-    Friend Shared Function Bild(ByVal form As Form, ByVal breite As Integer) As PictureBox
+    Private Shared Function Bild(ByVal form As Form, ByVal breite As Integer) As PictureBox
         Return form.Controls.OfType(Of PictureBox)().Single(Function(p) p.Width = breite)
     End Function
 

@@ -1,9 +1,5 @@
 Public Class Form2Tests
 
-    Private Shared Function Feld(ByVal f As Form, ByVal name As String) As TextBox
-        Return DirectCast(f.Controls.Find(name, True).Single(), TextBox)
-    End Function
-
     Private Shared Function MaterialrechnerÖffnen(ByVal hauptfenster As Form1) As Form2
         hauptfenster.MaterialverbrauchToolStripMenuItem1.PerformClick()
         Return Application.OpenForms.OfType(Of Form2)().Single()
@@ -14,23 +10,23 @@ Public Class Form2Tests
         Using hauptfenster As New Form1()
             Dim rechner = MaterialrechnerÖffnen(hauptfenster)
             Try
-                Feld(rechner, "TextBox1").Text = "1000"
-                Feld(rechner, "TextBox2").Text = "2000"
+                rechner.TextBox1.Text = "1000"
+                rechner.TextBox2.Text = "2000"
                 rechner.Button1.PerformClick()
-                Assert.Equal("11.88", Feld(rechner, "TextBox6").Text)
-                Assert.Equal("23.75", Feld(rechner, "TextBox14").Text)
-                Assert.Equal("0", Feld(rechner, "TextBox22").Text)
-                Assert.Equal("35.63", Feld(rechner, "TextBox46").Text)
-                Assert.Equal("47.51", Feld(rechner, "TextBox54").Text)
+                Assert.Equal("11.88", rechner.TextBox6.Text)
+                Assert.Equal("23.75", rechner.TextBox14.Text)
+                Assert.Equal("0", rechner.TextBox22.Text)
+                Assert.Equal("35.63", rechner.TextBox46.Text)
+                Assert.Equal("47.51", rechner.TextBox54.Text)
                 ' 1000 * 0.000125 = 0.125 rounds to the even 0.12; 2000 * 0.005625 = 11.25.
-                Assert.Equal("11.37", Feld(rechner, "TextBox47").Text)
+                Assert.Equal("11.37", rechner.TextBox47.Text)
 
                 rechner.Button3.PerformClick()
-                For Each name In {"TextBox1", "TextBox2", "TextBox6", "TextBox46", "TextBox54", "TextBox73"}
-                    Assert.Equal("", Feld(rechner, name).Text)
+                For Each feld In {rechner.TextBox1, rechner.TextBox2, rechner.TextBox6, rechner.TextBox46, rechner.TextBox54, rechner.TextBox73}
+                    Assert.Equal("", feld.Text)
                 Next
-                Assert.Equal("0.00", Feld(rechner, "TextBox9").Text)
-                Assert.Equal("0.00", Feld(rechner, "TextBox39").Text)
+                Assert.Equal("0.00", rechner.TextBox9.Text)
+                Assert.Equal("0.00", rechner.TextBox39.Text)
             Finally
                 rechner.Close()
             End Try
@@ -42,7 +38,7 @@ Public Class Form2Tests
         Using hauptfenster As New Form1()
             Dim rechner = MaterialrechnerÖffnen(hauptfenster)
             Assert.True(rechner.Visible)
-            Assert.True(Feld(rechner, "TextBox1").Visible)
+            Assert.True(rechner.TextBox1.Visible)
             rechner.Button2.PerformClick()
             Assert.True(rechner.IsDisposed)
             Assert.Empty(Application.OpenForms.OfType(Of Form2)())
