@@ -22,8 +22,9 @@ Partial Public Class Form2
         TextBox38.Text = Math.Round(Convert.ToDecimal(TextBox38.Text), 2).ToString
         ' Adding text to a number converts the text to a number, so this is a numeric sum of the
         ' five rounded values and not a text join. The total adds rounded parts, so it can differ
-        ' slightly from rounding the raw sum.
-        TextBox46.Text = Val(TextBox6.Text) + TextBox14.Text + TextBox22.Text + TextBox30.Text + TextBox38.Text
+        ' slightly from rounding the raw sum. CDbl reads a stored value with the current culture,
+        ' as it was written; Val would stop at a decimal comma.
+        TextBox46.Text = CDbl(TextBox6.Text) + TextBox14.Text + TextBox22.Text + TextBox30.Text + TextBox38.Text
         TextBox46.Text = Math.Round(Convert.ToDecimal(TextBox46.Text), 2).ToString
         ' This row has no level 5 term, so TextBox5 does not change TextBox47.
         TextBox7.Text = Val(TextBox1.Text) * 0.000125
@@ -34,7 +35,7 @@ Partial Public Class Form2
         TextBox23.Text = Math.Round(Convert.ToDecimal(TextBox23.Text), 2).ToString
         TextBox31.Text = Val(TextBox4.Text) * 0.006875
         TextBox31.Text = Math.Round(Convert.ToDecimal(TextBox31.Text), 2).ToString
-        TextBox47.Text = Val(TextBox7.Text) + TextBox15.Text + TextBox23.Text + TextBox31.Text
+        TextBox47.Text = CDbl(TextBox7.Text) + TextBox15.Text + TextBox23.Text + TextBox31.Text
         TextBox47.Text = Math.Round(Convert.ToDecimal(TextBox47.Text), 2).ToString
         TextBox8.Text = Val(TextBox1.Text) * 0.000125
         TextBox8.Text = Math.Round(Convert.ToDecimal(TextBox8.Text), 2).ToString
@@ -46,7 +47,7 @@ Partial Public Class Form2
         TextBox32.Text = Math.Round(Convert.ToDecimal(TextBox32.Text), 2).ToString
         TextBox40.Text = Val(TextBox5.Text) * 0.006875
         TextBox40.Text = Math.Round(Convert.ToDecimal(TextBox40.Text), 2).ToString
-        TextBox48.Text = Val(TextBox8.Text) + TextBox16.Text + TextBox24.Text + TextBox32.Text + TextBox40.Text
+        TextBox48.Text = CDbl(TextBox8.Text) + TextBox16.Text + TextBox24.Text + TextBox32.Text + TextBox40.Text
         TextBox48.Text = Math.Round(Convert.ToDecimal(TextBox48.Text), 2).ToString
         ' Level 1 does not enter this row or the next one, and only levels 2 to 5 are summed.
         TextBox17.Text = Val(TextBox2.Text) * 0.000125
@@ -57,7 +58,7 @@ Partial Public Class Form2
         TextBox33.Text = Math.Round(Convert.ToDecimal(TextBox33.Text), 2).ToString
         TextBox41.Text = Val(TextBox5.Text) * 0.005625
         TextBox41.Text = Math.Round(Convert.ToDecimal(TextBox41.Text), 2).ToString
-        TextBox49.Text = Val(TextBox17.Text) + TextBox25.Text + TextBox33.Text + TextBox41.Text
+        TextBox49.Text = CDbl(TextBox17.Text) + TextBox25.Text + TextBox33.Text + TextBox41.Text
         TextBox49.Text = Math.Round(Convert.ToDecimal(TextBox49.Text), 2).ToString
         TextBox18.Text = Val(TextBox2.Text) * 0.000125
         TextBox18.Text = Math.Round(Convert.ToDecimal(TextBox18.Text), 2).ToString
@@ -67,7 +68,7 @@ Partial Public Class Form2
         TextBox34.Text = Math.Round(Convert.ToDecimal(TextBox34.Text), 2).ToString
         TextBox42.Text = Val(TextBox5.Text) * 0.005625
         TextBox42.Text = Math.Round(Convert.ToDecimal(TextBox42.Text), 2).ToString
-        TextBox50.Text = Val(TextBox18.Text) + TextBox26.Text + TextBox34.Text + TextBox42.Text
+        TextBox50.Text = CDbl(TextBox18.Text) + TextBox26.Text + TextBox34.Text + TextBox42.Text
         TextBox50.Text = Math.Round(Convert.ToDecimal(TextBox50.Text), 2).ToString
         ' Only levels 3 to 5 count in this row.
         TextBox27.Text = Val(TextBox3.Text) * 0.000125
@@ -76,77 +77,77 @@ Partial Public Class Form2
         TextBox35.Text = Math.Round(Convert.ToDecimal(TextBox35.Text), 2).ToString
         TextBox43.Text = Val(TextBox5.Text) * 0.005625
         TextBox43.Text = Math.Round(Convert.ToDecimal(TextBox43.Text), 2).ToString
-        TextBox51.Text = Val(TextBox27.Text) + TextBox35.Text + TextBox43.Text
+        TextBox51.Text = CDbl(TextBox27.Text) + TextBox35.Text + TextBox43.Text
         TextBox51.Text = Math.Round(Convert.ToDecimal(TextBox51.Text), 2).ToString
         ' This row and the next one use only levels 4 and 5.
         TextBox36.Text = Val(TextBox4.Text) * 0.000125
         TextBox36.Text = Math.Round(Convert.ToDecimal(TextBox36.Text), 2).ToString
         TextBox44.Text = Val(TextBox5.Text) * 0.004375
         TextBox44.Text = Math.Round(Convert.ToDecimal(TextBox44.Text), 2).ToString
-        TextBox52.Text = Val(TextBox36.Text) + TextBox44.Text
+        TextBox52.Text = CDbl(TextBox36.Text) + TextBox44.Text
         TextBox52.Text = Math.Round(Convert.ToDecimal(TextBox52.Text), 2).ToString
         TextBox37.Text = Val(TextBox4.Text) * 0.000125
         TextBox37.Text = Math.Round(Convert.ToDecimal(TextBox37.Text), 2).ToString
         TextBox45.Text = Val(TextBox5.Text) * 0.001250
         TextBox45.Text = Math.Round(Convert.ToDecimal(TextBox45.Text), 2).ToString
-        TextBox53.Text = Val(TextBox37.Text) + TextBox45.Text
+        TextBox53.Text = CDbl(TextBox37.Text) + TextBox45.Text
         TextBox53.Text = Math.Round(Convert.ToDecimal(TextBox53.Text), 2).ToString
         ' The building counts below divide the rounded goods totals by fixed rates. Example: a
         ' total of 12 in TextBox46 gives 16, 5, 4 and 6 in the next four boxes.
-        TextBox54.Text = Val(TextBox46.Text) / 0.75
+        TextBox54.Text = CDbl(TextBox46.Text) / 0.75
         TextBox54.Text = Math.Round(Convert.ToDecimal(TextBox54.Text), 2).ToString
-        TextBox56.Text = Val(TextBox46.Text) / 2.4
+        TextBox56.Text = CDbl(TextBox46.Text) / 2.4
         TextBox56.Text = Math.Round(Convert.ToDecimal(TextBox56.Text), 2).ToString
         ' Doubles the rounded value of TextBox56, so it must run after that box is set. The result
         ' can differ from TextBox46 / 1.2 in the last place.
-        TextBox55.Text = Val(TextBox56.Text) * 2
+        TextBox55.Text = CDbl(TextBox56.Text) * 2
         TextBox55.Text = Math.Round(Convert.ToDecimal(TextBox55.Text), 2).ToString
-        TextBox59.Text = Val(TextBox46.Text) / 3
+        TextBox59.Text = CDbl(TextBox46.Text) / 3
         TextBox59.Text = Math.Round(Convert.ToDecimal(TextBox59.Text), 2).ToString
-        TextBox58.Text = Val(TextBox59.Text) * 2
+        TextBox58.Text = CDbl(TextBox59.Text) * 2
         TextBox58.Text = Math.Round(Convert.ToDecimal(TextBox58.Text), 2).ToString
         ' Chains off TextBox58, so it ends up as four times the rounded TextBox59.
-        TextBox57.Text = Val(TextBox58.Text) * 2
+        TextBox57.Text = CDbl(TextBox58.Text) * 2
         TextBox57.Text = Math.Round(Convert.ToDecimal(TextBox57.Text), 2).ToString
-        TextBox60.Text = Val(TextBox46.Text) / 2
+        TextBox60.Text = CDbl(TextBox46.Text) / 2
         TextBox60.Text = Math.Round(Convert.ToDecimal(TextBox60.Text), 2).ToString
         ' TextBox65 is read by the two building rows below, so it has to be set before them.
-        TextBox65.Text = Val(TextBox52.Text) / 2
+        TextBox65.Text = CDbl(TextBox52.Text) / 2
         TextBox65.Text = Math.Round(Convert.ToDecimal(TextBox65.Text), 2).ToString
         ' The division inside Val converts the text to a number first, and TextBox65 is also
         ' multiplied as a number. Example: 3.9 in TextBox47 and 1 in TextBox65 give 2 + 1.77 =
         ' 3.77.
         TextBox62.Text = Val(TextBox47.Text / 1.95) + TextBox65.Text * 1.77
         TextBox62.Text = Math.Round(Convert.ToDecimal(TextBox62.Text), 2).ToString
-        TextBox61.Text = Val(TextBox62.Text) * 2
+        TextBox61.Text = CDbl(TextBox62.Text) * 2
         TextBox61.Text = Math.Round(Convert.ToDecimal(TextBox61.Text), 2).ToString
         ' Same pattern, with TextBox65 added once. Example: 3.45 in TextBox47 and 1 in TextBox65
         ' give 2.
         TextBox64.Text = Val(TextBox47.Text / 3.45) + TextBox65.Text
         TextBox64.Text = Math.Round(Convert.ToDecimal(TextBox64.Text), 2).ToString
-        TextBox63.Text = Val(TextBox64.Text) * 2
+        TextBox63.Text = CDbl(TextBox64.Text) * 2
         TextBox63.Text = Math.Round(Convert.ToDecimal(TextBox63.Text), 2).ToString
         ' Example: 2.5 in TextBox53 gives 2, and TextBox66 then gets 1.
-        TextBox67.Text = Val(TextBox53.Text) / 1.25
+        TextBox67.Text = CDbl(TextBox53.Text) / 1.25
         TextBox67.Text = Math.Round(Convert.ToDecimal(TextBox67.Text), 2).ToString
-        TextBox66.Text = Val(TextBox67.Text) * 0.5
+        TextBox66.Text = CDbl(TextBox67.Text) * 0.5
         TextBox66.Text = Math.Round(Convert.ToDecimal(TextBox66.Text), 2).ToString
         ' Example: 2.3 in TextBox48 gives 2 here, 0.92 in TextBox70 and 1.84 in TextBox69.
-        TextBox68.Text = Val(TextBox48.Text) / 1.15
+        TextBox68.Text = CDbl(TextBox48.Text) / 1.15
         TextBox68.Text = Math.Round(Convert.ToDecimal(TextBox68.Text), 2).ToString
-        TextBox70.Text = Val(TextBox48.Text) / 2.5
+        TextBox70.Text = CDbl(TextBox48.Text) / 2.5
         TextBox70.Text = Math.Round(Convert.ToDecimal(TextBox70.Text), 2).ToString
-        TextBox69.Text = Val(TextBox70.Text) * 2
+        TextBox69.Text = CDbl(TextBox70.Text) * 2
         TextBox69.Text = Math.Round(Convert.ToDecimal(TextBox69.Text), 2).ToString
         ' TextBox71 and TextBox72 use the same rate, one on TextBox51 and one on TextBox49.
-        TextBox71.Text = Val(TextBox51.Text) / 1.4
+        TextBox71.Text = CDbl(TextBox51.Text) / 1.4
         TextBox71.Text = Math.Round(Convert.ToDecimal(TextBox71.Text), 2).ToString
-        TextBox72.Text = Val(TextBox49.Text) / 1.4
+        TextBox72.Text = CDbl(TextBox49.Text) / 1.4
         TextBox72.Text = Math.Round(Convert.ToDecimal(TextBox72.Text), 2).ToString
         ' TextBox73 doubles this rounded half, so it can come out 0.01 away from TextBox50.
-        TextBox74.Text = Val(TextBox50.Text) / 2
+        TextBox74.Text = CDbl(TextBox50.Text) / 2
         TextBox74.Text = Math.Round(Convert.ToDecimal(TextBox74.Text), 2).ToString
-        TextBox73.Text = Val(TextBox74.Text) * 2
+        TextBox73.Text = CDbl(TextBox74.Text) * 2
         TextBox73.Text = Math.Round(Convert.ToDecimal(TextBox73.Text), 2).ToString
     End Sub
 

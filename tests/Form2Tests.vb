@@ -7,6 +7,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub BerechnenFülltWarenUndGebäude()
+        Dim kultur = Threading.Thread.CurrentThread.CurrentCulture
         Using hauptfenster As New Form1()
             Dim rechner = MaterialrechnerÖffnen(hauptfenster)
             Try
@@ -27,7 +28,19 @@ Public Class Form2Tests
                 Next
                 Assert.Equal("0.00", rechner.TextBox9.Text)
                 Assert.Equal("0.00", rechner.TextBox39.Text)
+
+                ' Under de-DE the boxes hold "11,88"; the sums and the rows built on them read the whole value.
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                rechner.TextBox1.Text = "1000"
+                rechner.TextBox2.Text = "2000"
+                rechner.Button1.PerformClick()
+                Assert.Equal("35,63", rechner.TextBox46.Text)
+                Assert.Equal("11,37", rechner.TextBox47.Text)
+                Assert.Equal("47,51", rechner.TextBox54.Text)
+                Assert.Equal("5,83", rechner.TextBox62.Text)
+                Assert.Equal("0,24", rechner.TextBox73.Text)
             Finally
+                Threading.Thread.CurrentThread.CurrentCulture = kultur
                 rechner.Close()
             End Try
         End Using
