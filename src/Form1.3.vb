@@ -18,10 +18,9 @@ Partial Public Class Form1
         TextBox1.Text = ("Name: Wohnhaus Pioniere" & vbNewLine & vbNewLine & "Platz für Bewohner: 2" & vbNewLine & vbNewLine & "Baukosten:" & vbNewLine & "Gold: ---" & vbNewLine & "Werkzeuge: ---" & vbNewLine & "Holz: 3" & vbNewLine & "Ziegel: ---" & vbNewLine & vbNewLine & "Verfügbar ab: Beginn" & vbNewLine & vbNewLine & "Grösse: 2x2" & vbNewLine & vbNewLine & "Beschreibung:" & vbNewLine & "Dies ist das einzige Haus das manuell gebaut werden kann. Sobald die Pioniere Ihre Bedürfnisse erfüllt haben werden Sie Ihr Haus auf die nächste Stufe ausbauen.")
         ' Load reads the file synchronously and throws if it is missing or not a readable image. A
         ' relative path like this one is resolved against the process's current working directory,
-        ' which need not be the folder of the executable, so starting the program from another
-        ' directory makes every picture fail. The text box is filled first, so if this throws,
-        ' TextBox1 already shows the new building while the rest of the handler is skipped: img
-        ' keeps its old position and visibility, and img2 is not hidden.
+        ' which the program's start sets to the folder of the executable. The text box is filled
+        ' first, so if this throws, TextBox1 already shows the new building while the rest of the
+        ' handler is skipped: img keeps its old position and visibility, and img2 is not hidden.
         img.Load("Pictures/Wohnhaus Pioniere.jpg")
         ' Assigning the form as Parent makes the Left and Top values below form client
         ' coordinates. Every handler repeats this, so any entry can be the first one chosen and
