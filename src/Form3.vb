@@ -2,7 +2,7 @@ Imports System
 Public Class Form3
     Dim img As New PictureBox
 
-    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The relative path resolves against the current working directory, and a missing file
         ' makes Load throw here.
         img.Load("Pictures/TastaturbelegungListe.jpg")
