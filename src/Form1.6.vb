@@ -356,10 +356,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Second material-use entry. Unlike MaterialverbrauchToolStripMenuItem, which draws its chart
+    ''' The Materialrechner entry. Unlike MaterialverbrauchToolStripMenuItem, which draws its chart
     ''' inside this form, this one opens Form2.
     ''' </summary>
-    Private Sub MaterialverbrauchToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaterialverbrauchToolStripMenuItem1.Click
+    Private Sub MaterialrechnerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaterialrechnerToolStripMenuItem.Click
         ' Form2 is the Visual Basic default instance, so repeated clicks show the same window
         ' instead of opening copies.
         Form2.Show()

@@ -123,7 +123,7 @@ Partial Class Form1
         Me.FreierHändlerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MaterialverbrauchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ForderungenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MaterialverbrauchToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MaterialrechnerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TastaturbelegungToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TippsTricksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Seite1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -166,7 +166,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DatenbankToolStripMenuItem, Me.MaterialverbrauchToolStripMenuItem1, Me.TastaturbelegungToolStripMenuItem, Me.TippsTricksToolStripMenuItem, Me.LinksToolStripMenuItem, Me.InfoToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DatenbankToolStripMenuItem, Me.MaterialrechnerToolStripMenuItem, Me.TastaturbelegungToolStripMenuItem, Me.TippsTricksToolStripMenuItem, Me.LinksToolStripMenuItem, Me.InfoToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(592, 24)
@@ -864,11 +864,11 @@ Partial Class Form1
         Me.ForderungenToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
         Me.ForderungenToolStripMenuItem.Text = "Forderungen"
         '
-        'MaterialverbrauchToolStripMenuItem1
+        'MaterialrechnerToolStripMenuItem
         '
-        Me.MaterialverbrauchToolStripMenuItem1.Name = "MaterialverbrauchToolStripMenuItem1"
-        Me.MaterialverbrauchToolStripMenuItem1.Size = New System.Drawing.Size(102, 20)
-        Me.MaterialverbrauchToolStripMenuItem1.Text = "Materialrechner"
+        Me.MaterialrechnerToolStripMenuItem.Name = "MaterialrechnerToolStripMenuItem"
+        Me.MaterialrechnerToolStripMenuItem.Size = New System.Drawing.Size(102, 20)
+        Me.MaterialrechnerToolStripMenuItem.Text = "Materialrechner"
         '
         'TastaturbelegungToolStripMenuItem
         '

@@ -83,11 +83,7 @@ Partial Public Class Form1
     Friend WithEvents BergwerkeUWeiterverabeitungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DiversesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FreierHändlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' The suffix 1 keeps this field distinct from MaterialverbrauchToolStripMenuItem. The two are
-    ''' separate items, so a handler bound to one does not fire for the other.
-    ''' </summary>
-    Friend WithEvents MaterialverbrauchToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaterialrechnerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TippsTricksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ForderungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Seite1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

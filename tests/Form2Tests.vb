@@ -1,7 +1,7 @@
 Public Class Form2Tests
 
     Private Shared Function MaterialrechnerÖffnen(ByVal hauptfenster As Form1) As Form2
-        hauptfenster.MaterialverbrauchToolStripMenuItem1.PerformClick()
+        hauptfenster.MaterialrechnerToolStripMenuItem.PerformClick()
         Return Application.OpenForms.OfType(Of Form2)().Single()
     End Function
 
