@@ -111,11 +111,7 @@ Partial Public Class Form1
         img2.Hide()
     End Sub
 
-    ''' <summary>
-    ''' The menu item is spelled Muskettenbauer, while the text and the file name use Musketenbauer.
-    ''' Load only sees the literal path, so the picture must exist under the single-t spelling.
-    ''' </summary>
-    Private Sub MuskettenbauerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MuskettenbauerToolStripMenuItem.Click
+    Private Sub MusketenbauerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MusketenbauerToolStripMenuItem.Click
         TextBox1.Text = "Name: Musketenbauer" + vbNewLine + vbNewLine + "Baukosten:" + vbNewLine + "Gold: 600" + vbNewLine + "Werkzeuge: 9" + vbNewLine + "Holz: 4" + vbNewLine + "Ziegel: 10" + vbNewLine + vbNewLine + "Betriebskosten: 45 / 20" + vbNewLine + vbNewLine + "Verfügbar ab: 400 Kaufleute" + vbNewLine + vbNewLine + "Grösse: 2x2" + vbNewLine + vbNewLine + "Lagerplatz für Produktionsware: 4t" + vbNewLine + vbNewLine + "Produkt: Musketen" + vbNewLine + vbNewLine + "Beschreibung:" + vbNewLine + "Der Musketenbauer stellt Musketen her die Ihr verwenden könnt um Soldaten auszubilden."
         img.Load("Pictures/Musketenbauer.jpg")
         img.Parent = Me

@@ -78,7 +78,7 @@ Partial Class Form1
         Me.SchneidereiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KanonengiessereiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GoldschmiedeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MuskettenbauerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MusketenbauerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VerteidigungsanlagenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PalisadeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HolztorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -492,7 +492,7 @@ Partial Class Form1
         '
         'HandwerksbetriebeToolStripMenuItem
         '
-        Me.HandwerksbetriebeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WebstubeToolStripMenuItem, Me.FleischereiToolStripMenuItem, Me.SteinmetzToolStripMenuItem, Me.TabakwarenToolStripMenuItem1, Me.RumbrennereiToolStripMenuItem, Me.GetreidemühleToolStripMenuItem, Me.WassermühleToolStripMenuItem, Me.BäckereiToolStripMenuItem, Me.WerkzeugschmiedeToolStripMenuItem, Me.ErzschmelzeToolStripMenuItem, Me.SchwertschmiedeToolStripMenuItem, Me.WebereiToolStripMenuItem, Me.SchneidereiToolStripMenuItem, Me.KanonengiessereiToolStripMenuItem, Me.GoldschmiedeToolStripMenuItem, Me.MuskettenbauerToolStripMenuItem})
+        Me.HandwerksbetriebeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WebstubeToolStripMenuItem, Me.FleischereiToolStripMenuItem, Me.SteinmetzToolStripMenuItem, Me.TabakwarenToolStripMenuItem1, Me.RumbrennereiToolStripMenuItem, Me.GetreidemühleToolStripMenuItem, Me.WassermühleToolStripMenuItem, Me.BäckereiToolStripMenuItem, Me.WerkzeugschmiedeToolStripMenuItem, Me.ErzschmelzeToolStripMenuItem, Me.SchwertschmiedeToolStripMenuItem, Me.WebereiToolStripMenuItem, Me.SchneidereiToolStripMenuItem, Me.KanonengiessereiToolStripMenuItem, Me.GoldschmiedeToolStripMenuItem, Me.MusketenbauerToolStripMenuItem})
         Me.HandwerksbetriebeToolStripMenuItem.Name = "HandwerksbetriebeToolStripMenuItem"
         Me.HandwerksbetriebeToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
         Me.HandwerksbetriebeToolStripMenuItem.Text = "Handwerksbetriebe"
@@ -587,11 +587,11 @@ Partial Class Form1
         Me.GoldschmiedeToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
         Me.GoldschmiedeToolStripMenuItem.Text = "Goldschmiede"
         '
-        'MuskettenbauerToolStripMenuItem
+        'MusketenbauerToolStripMenuItem
         '
-        Me.MuskettenbauerToolStripMenuItem.Name = "MuskettenbauerToolStripMenuItem"
-        Me.MuskettenbauerToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
-        Me.MuskettenbauerToolStripMenuItem.Text = "Musketenbauer"
+        Me.MusketenbauerToolStripMenuItem.Name = "MusketenbauerToolStripMenuItem"
+        Me.MusketenbauerToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.MusketenbauerToolStripMenuItem.Text = "Musketenbauer"
         '
         'VerteidigungsanlagenToolStripMenuItem
         '

@@ -55,7 +55,7 @@ Partial Public Class Form1
     Friend WithEvents SchneidereiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KanonengiessereiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GoldschmiedeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MuskettenbauerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MusketenbauerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PalisadeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HolztorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HolzwachturmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
