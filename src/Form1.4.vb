@@ -393,7 +393,7 @@ Partial Public Class Form1
         img2.Hide()
     End Sub
 
-    Private Sub TabakwarenToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabakwarenToolStripMenuItem1.Click
+    Private Sub TabakwarenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabakwarenToolStripMenuItem.Click
         ' Tabakwaren needs two Tabakplantagen, fed in turn by Tabakfeld tiles. All three entries
         ' unlock at 40 Siedler.
         TextBox1.Text = "Name: Tabakwaren" & vbCrLf & vbCrLf & "Baukosten:" & vbCrLf & "Gold: 200" & vbCrLf & "Werkzeuge: 3" & vbCrLf & "Holz: 2" & vbCrLf & "Ziegel: 5" & vbCrLf & vbCrLf & "Betriebskosten: 20 / 10" & vbCrLf & vbCrLf & "Verfügbar ab: 40 Siedler" & vbCrLf & vbCrLf & "Benötigt 2 Tabakplantagen als Versorger" & vbCrLf & vbCrLf & "Grösse: 2x2" & vbCrLf & vbCrLf & "Lagerplatz für Produktionsware: 4t" & vbCrLf & vbCrLf & "Produkt: Tabakwaren" & vbCrLf & vbCrLf & "Beschreibung:" & vbCrLf & "Im Gebäude Tabakwaren wird Tabak so weiterverarbeitet damit Eure Einwohner rauchen können. *hust hust*"

@@ -66,7 +66,7 @@ Partial Class Form1
         Me.WebstubeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FleischereiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SteinmetzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TabakwarenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TabakwarenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RumbrennereiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GetreidemühleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WassermühleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -492,7 +492,7 @@ Partial Class Form1
         '
         'HandwerksbetriebeToolStripMenuItem
         '
-        Me.HandwerksbetriebeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WebstubeToolStripMenuItem, Me.FleischereiToolStripMenuItem, Me.SteinmetzToolStripMenuItem, Me.TabakwarenToolStripMenuItem1, Me.RumbrennereiToolStripMenuItem, Me.GetreidemühleToolStripMenuItem, Me.WassermühleToolStripMenuItem, Me.BäckereiToolStripMenuItem, Me.WerkzeugschmiedeToolStripMenuItem, Me.ErzschmelzeToolStripMenuItem, Me.SchwertschmiedeToolStripMenuItem, Me.WebereiToolStripMenuItem, Me.SchneidereiToolStripMenuItem, Me.KanonengiessereiToolStripMenuItem, Me.GoldschmiedeToolStripMenuItem, Me.MusketenbauerToolStripMenuItem})
+        Me.HandwerksbetriebeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WebstubeToolStripMenuItem, Me.FleischereiToolStripMenuItem, Me.SteinmetzToolStripMenuItem, Me.TabakwarenToolStripMenuItem, Me.RumbrennereiToolStripMenuItem, Me.GetreidemühleToolStripMenuItem, Me.WassermühleToolStripMenuItem, Me.BäckereiToolStripMenuItem, Me.WerkzeugschmiedeToolStripMenuItem, Me.ErzschmelzeToolStripMenuItem, Me.SchwertschmiedeToolStripMenuItem, Me.WebereiToolStripMenuItem, Me.SchneidereiToolStripMenuItem, Me.KanonengiessereiToolStripMenuItem, Me.GoldschmiedeToolStripMenuItem, Me.MusketenbauerToolStripMenuItem})
         Me.HandwerksbetriebeToolStripMenuItem.Name = "HandwerksbetriebeToolStripMenuItem"
         Me.HandwerksbetriebeToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
         Me.HandwerksbetriebeToolStripMenuItem.Text = "Handwerksbetriebe"
@@ -515,11 +515,11 @@ Partial Class Form1
         Me.SteinmetzToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
         Me.SteinmetzToolStripMenuItem.Text = "Steinmetz"
         '
-        'TabakwarenToolStripMenuItem1
+        'TabakwarenToolStripMenuItem
         '
-        Me.TabakwarenToolStripMenuItem1.Name = "TabakwarenToolStripMenuItem1"
-        Me.TabakwarenToolStripMenuItem1.Size = New System.Drawing.Size(177, 22)
-        Me.TabakwarenToolStripMenuItem1.Text = "Tabakwaren"
+        Me.TabakwarenToolStripMenuItem.Name = "TabakwarenToolStripMenuItem"
+        Me.TabakwarenToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.TabakwarenToolStripMenuItem.Text = "Tabakwaren"
         '
         'RumbrennereiToolStripMenuItem
         '

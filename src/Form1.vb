@@ -43,7 +43,7 @@ Partial Public Class Form1
 
     Friend WithEvents FleischereiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SteinmetzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TabakwarenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabakwarenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RumbrennereiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GetreidemühleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WassermühleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
