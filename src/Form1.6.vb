@@ -118,7 +118,6 @@ Partial Public Class Form1
             .Show()
         End With
         img2.Hide()
-        img2.Hide()
     End Sub
 
     Private Sub ÜberDasProgrammToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜberDasProgrammToolStripMenuItem.Click
