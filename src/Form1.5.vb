@@ -12,9 +12,10 @@ Partial Public Class Form1
         ' and fail on non-numeric text, whereas & always concatenates.
         TextBox1.Text = "Name: Werkzeugschmiede" + vbNewLine + vbNewLine + "Baukosten:" + vbNewLine + "Gold: 150" + vbNewLine + "Werkzeuge: 3" + vbNewLine + "Holz: 2" + vbNewLine + "Ziegel: 5" + vbNewLine + vbNewLine + "Betriebskosten: 25 / 10" + vbNewLine + vbNewLine + "Verfügbar ab: 100 Siedler" + vbNewLine + vbNewLine + "Benötigt eine halbe Erzschmelze als Versorger" + vbNewLine + vbNewLine + "Grösse: 2x2" + vbNewLine + vbNewLine + "Lagerplatz für Produktionsware: 4t" + vbNewLine + vbNewLine + "Produkt: Werkzeuge" + vbNewLine + vbNewLine + "Beschreibung:" + vbNewLine + "In der Werkzeugschmiede wird aus Eisen Werkzeug hergestellt. Werkzeuge braucht Ihr für alle Möglichen Gebäude und damit Eure Einwohner Ihre Häuser ausbauen können."
         ' Load reads the file synchronously. A relative path like this one is resolved against the
-        ' process's current directory, which is not necessarily the folder of the executable. A
-        ' missing or unreadable file throws here. TextBox1 is assigned one line earlier, so on
-        ' failure the text shows the new entry while the picture keeps the previous image.
+        ' process's current directory, which the program's start sets to the folder of the
+        ' executable. A missing or unreadable file throws here. TextBox1 is assigned one line
+        ' earlier, so on failure the text shows the new entry while the picture keeps the previous
+        ' image.
         img.Load("Pictures/Werkzeugschmiede.jpg")
         ' A control is only drawn once it belongs to a parent's Controls collection. Assigning the
         ' same form again does not add the picture a second time, so repeated clicks leave a

@@ -9,10 +9,9 @@ Partial Public Class Form1
     Private Sub InfanteristToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfanteristToolStripMenuItem.Click
         TextBox1.Text = "Name: Infanterist" & vbNewLine & vbNewLine & "Baukosten:" & vbNewLine & "Schwerter: 3" & vbNewLine & vbNewLine & "Heereskosten: 5" & vbNewLine & vbNewLine & "Beschreibung:" & vbNewLine & "Der Infanterist ist ein Soldat der im Nahkampf an die Gegner rangeht."
         With img
-            ' The path is relative, so it resolves against the current working directory rather
-            ' than the program folder; the Pictures folder must be reachable from wherever the
-            ' program is started. Load reads the file synchronously and throws if it cannot, and
-            ' no handler here catches that.
+            ' The path is relative, so it resolves against the current working directory, which
+            ' the program's start sets to the program folder. Load reads the file synchronously
+            ' and throws if it cannot, and no handler here catches that.
             .Load("Pictures/Infanterist.jpg")
             ' Assigning the form as parent on every call keeps the box on this form, whether or
             ' not it was already placed there.
