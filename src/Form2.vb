@@ -114,16 +114,16 @@ Partial Public Class Form2
         ' TextBox65 is read by the two building rows below, so it has to be set before them.
         TextBox65.Text = CDbl(TextBox52.Text) / 2
         TextBox65.Text = Math.Round(Convert.ToDecimal(TextBox65.Text), 2).ToString
-        ' The division inside Val converts the text to a number first, and TextBox65 is also
+        ' The division converts the text to a number first, and TextBox65 is also
         ' multiplied as a number. Example: 3.9 in TextBox47 and 1 in TextBox65 give 2 + 1.77 =
         ' 3.77.
-        TextBox62.Text = Val(TextBox47.Text / 1.95) + TextBox65.Text * 1.77
+        TextBox62.Text = TextBox47.Text / 1.95 + TextBox65.Text * 1.77
         TextBox62.Text = Math.Round(Convert.ToDecimal(TextBox62.Text), 2).ToString
         TextBox61.Text = CDbl(TextBox62.Text) * 2
         TextBox61.Text = Math.Round(Convert.ToDecimal(TextBox61.Text), 2).ToString
         ' Same pattern, with TextBox65 added once. Example: 3.45 in TextBox47 and 1 in TextBox65
         ' give 2.
-        TextBox64.Text = Val(TextBox47.Text / 3.45) + TextBox65.Text
+        TextBox64.Text = TextBox47.Text / 3.45 + TextBox65.Text
         TextBox64.Text = Math.Round(Convert.ToDecimal(TextBox64.Text), 2).ToString
         TextBox63.Text = CDbl(TextBox64.Text) * 2
         TextBox63.Text = Math.Round(Convert.ToDecimal(TextBox63.Text), 2).ToString
